@@ -185,7 +185,7 @@ Partial Class InvoiceProgram
         'chkTax
         '
         Me.chkTax.AutoSize = True
-        Me.chkTax.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InvoicesBindingSource, "Tax", True))
+        Me.chkTax.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InvoicesBindingSource, "Tax", True))
         Me.chkTax.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.chkTax.Location = New System.Drawing.Point(57, 494)
         Me.chkTax.Name = "chkTax"
@@ -460,7 +460,6 @@ Partial Class InvoiceProgram
         '
         'InvoicesBindingNavigator
         '
-        Me.InvoicesBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.InvoicesBindingNavigator.BindingSource = Me.InvoicesBindingSource
         Me.InvoicesBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.InvoicesBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
@@ -917,7 +916,7 @@ Partial Class InvoiceProgram
         'MonthCalendar1
         '
         Me.MonthCalendar1.CalendarDimensions = New System.Drawing.Size(3, 3)
-        Me.MonthCalendar1.DataBindings.Add(New System.Windows.Forms.Binding("SelectionRange", Me.InvoicesBindingSource, "InvoiceDate", True))
+        Me.MonthCalendar1.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.InvoicesBindingSource, "InvoiceDate", True))
         Me.MonthCalendar1.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.InvoicesBindingSource, "InvoiceDate", True))
         Me.MonthCalendar1.Location = New System.Drawing.Point(0, 30)
         Me.MonthCalendar1.Name = "MonthCalendar1"

@@ -21,6 +21,11 @@ Public Class InvoiceProgram
         lbltaxcalc.Text = FormatCurrency(lbltaxcalc.Text)
         ToolStripStatusDate.Text = Today()
         ToolStripStatusTTip.Text = ""
+        ' Both run after the bindings have shown the current invoice.
+        AddHandler InvoicesBindingSource.CurrencyManager.PositionChanged, AddressOf InvoicesBindingSource_PositionChanged
+        For Each FieldBinding As Binding In InvoicesBindingSource.CurrencyManager.Bindings
+            AddHandler FieldBinding.Parse, AddressOf Binding_Parse
+        Next
         ' Saves all of the form's labels in a collection
         With colFormLabels
             .Add(lblinvoicedate)
@@ -129,7 +134,7 @@ Public Class InvoiceProgram
         ' The process ends after this block whether or not the save succeeded.
         If Reponse = DialogResult.Yes Then
             Try
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.InvoicesBindingSource.EndEdit()
                 Me.InvoicesTableAdapter.Update(Me.InvoiceDataSet.Invoices)
             Catch ex As Exception
@@ -351,13 +356,13 @@ Public Class InvoiceProgram
     End Sub
 
     ''' <summary>
-    ''' Validate pushes pending control edits into the binding. EndEdit then commits the current row
+    ''' ValidateChildren pushes pending control edits into the binding. EndEdit then commits the current row
     ''' to the DataSet before Update writes it. A failure only shows a message, and the changes stay
     ''' in the DataSet.
     ''' </summary>
     Private Sub Save()
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.InvoicesBindingSource.EndEdit()
             Me.InvoicesTableAdapter.Update(Me.InvoiceDataSet.Invoices)
         Catch ex As Exception
@@ -383,7 +388,7 @@ Public Class InvoiceProgram
         Reponse = MessageBox.Show("Do you want to save?", "Save", MessageBoxButtons.YesNo)
         If Reponse = DialogResult.Yes Then
             Try
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.InvoicesBindingSource.EndEdit()
                 Me.InvoicesTableAdapter.Update(Me.InvoiceDataSet.Invoices)
             Catch ex As Exception
@@ -401,9 +406,10 @@ Public Class InvoiceProgram
     End Sub
 
     ''' <summary>
-    ''' This runs after the navigator has added a new row, so the defaults land in the new record.
+    ''' The new row is added and shown first, so the defaults land in the new record.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        InvoicesBindingSource.Position = InvoicesBindingSource.IndexOf(InvoicesBindingSource.AddNew())
         Resets()
     End Sub
 
@@ -411,8 +417,22 @@ Public Class InvoiceProgram
     ''' The subtotal, tax and total labels are not bound, so they must be recomputed for each
     ''' record.
     ''' </summary>
-    Private Sub InvoicesBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoicesBindingSource.PositionChanged
+    Private Sub InvoicesBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Calc()
+    End Sub
+
+    ''' <summary>
+    ''' Like the .NET Framework's binding, and unlike Mono's, an empty box gives DBNull and currency
+    ''' text such as "$10.00", which Calc writes into txtPrice, gives a Decimal.
+    ''' </summary>
+    Private Sub Binding_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso e.DesiredType IsNot GetType(String) Then
+            If e.Value = "" Then
+                e.Value = DBNull.Value
+            ElseIf e.DesiredType Is GetType(Decimal) Then
+                e.Value = CDec(e.Value)
+            End If
+        End If
     End Sub
 
     ''' <summary>

@@ -41,13 +41,14 @@ Namespace invoiceDataSetTableAdapters
         
         '''<summary>
         '''The command builder writes INSERT, UPDATE and DELETE from the SELECT. It leaves the
-        '''autoincrement InvoiceNumber out of INSERT, so the insert reads the new number back.
+        '''autoincrement InvoiceNumber out of INSERT, so the insert reads the new number back; the
+        '''builder rewrites the commands it owns for each row, so the insert is a copy of its own.
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT PhoneNumber, InvoiceNumber, InvoiceDate, CustomerFirstName, CustomerLastName, Address, City, State, Zip, PartNumber, Description, Quantity, Price, Tax FROM Invoices", New Global.Mono.Data.Sqlite.SqliteConnection(Global.Invoice_Program.My.MySettings.Default.invoiceConnectionString))
             Dim builder As Global.Mono.Data.Sqlite.SqliteCommandBuilder = New Global.Mono.Data.Sqlite.SqliteCommandBuilder(Me._adapter)
-            Me._adapter.InsertCommand = builder.GetInsertCommand
+            Me._adapter.InsertCommand = CType(builder.GetInsertCommand.Clone,Global.Mono.Data.Sqlite.SqliteCommand)
             Me._adapter.InsertCommand.CommandText = (Me._adapter.InsertCommand.CommandText + "; SELECT last_insert_rowid() AS InvoiceNumber")
             Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = builder.GetUpdateCommand

@@ -483,6 +483,8 @@ Public Class invoiceDataSet
             MyBase.Columns.Add(Me.columnTax)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnInvoiceNumber}, true))
             Me.columnInvoiceNumber.AutoIncrement = true
+            Me.columnInvoiceNumber.AutoIncrementSeed = -1
+            Me.columnInvoiceNumber.AutoIncrementStep = -1
             Me.columnInvoiceNumber.AllowDBNull = false
             Me.columnInvoiceNumber.Unique = true
             Me.columnCustomerFirstName.MaxLength = 50
@@ -492,6 +494,8 @@ Public Class invoiceDataSet
             Me.columnState.MaxLength = 50
             Me.columnPartNumber.MaxLength = 50
             Me.columnDescription.MaxLength = 50
+            Me.columnInvoiceDate.DefaultValue = CType(Date.Today,Date)
+            Me.columnTax.DefaultValue = CType(false,Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
