@@ -693,7 +693,7 @@ Partial Class InvoiceProgram
         Me.lblSubtotalCalc.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSubtotalCalc.Location = New System.Drawing.Point(327, 522)
         Me.lblSubtotalCalc.Name = "lblSubtotalCalc"
-        Me.lblSubtotalCalc.Size = New System.Drawing.Size(143, 13)
+        Me.lblSubtotalCalc.Size = New System.Drawing.Size(143, 17)
         Me.lblSubtotalCalc.TabIndex = 14
         Me.lblSubtotalCalc.Text = "$0.00"
         Me.lblSubtotalCalc.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -5,7 +5,7 @@ Namespace CrystalDecisions.Windows.Forms
     Public Class CrystalReportViewer
         Inherits System.Windows.Forms.UserControl
 
-        Private ReadOnly Grid As New System.Windows.Forms.DataGridView With {.Dock = System.Windows.Forms.DockStyle.Fill, .ReadOnly = True}
+        Private ReadOnly Grid As New System.Windows.Forms.DataGridView With {.Dock = System.Windows.Forms.DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
         Private Report As CrystalReports.Engine.ReportClass
 
         Public Sub New()

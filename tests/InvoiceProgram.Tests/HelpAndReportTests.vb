@@ -34,7 +34,7 @@ Public Class HelpAndReportTests
 
     Private Shared Function ShownNames(ByVal view As Form) As String()
         Dim grid As DataGridView = view.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer).Single().Controls.OfType(Of DataGridView).Single()
-        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(row) Not row.IsNewRow).Select(Function(row) CStr(row.Cells("CustomerFirstName").Value)).ToArray()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells("CustomerFirstName").Value)).ToArray()
     End Function
 
     <Fact>
