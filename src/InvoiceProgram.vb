@@ -21,7 +21,7 @@ Public Class InvoiceProgram
         lbltaxcalc.Text = FormatCurrency(lbltaxcalc.Text)
         ToolStripStatusDate.Text = Today()
         ToolStripStatusTTip.Text = ""
-        ' Both run after the bindings have shown the current invoice.
+        ' The currency manager's PositionChanged comes after the bindings have shown the invoice.
         AddHandler InvoicesBindingSource.CurrencyManager.PositionChanged, AddressOf InvoicesBindingSource_PositionChanged
         For Each FieldBinding As Binding In InvoicesBindingSource.CurrencyManager.Bindings
             AddHandler FieldBinding.Parse, AddressOf Binding_Parse
@@ -356,9 +356,9 @@ Public Class InvoiceProgram
     End Sub
 
     ''' <summary>
-    ''' ValidateChildren pushes pending control edits into the binding. EndEdit then commits the current row
-    ''' to the DataSet before Update writes it. A failure only shows a message, and the changes stay
-    ''' in the DataSet.
+    ''' ValidateChildren pushes pending control edits into the binding. EndEdit then commits the
+    ''' current row to the DataSet before Update writes it. A failure only shows a message, and the
+    ''' changes stay in the DataSet.
     ''' </summary>
     Private Sub Save()
         Try
