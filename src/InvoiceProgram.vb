@@ -371,6 +371,14 @@ Public Class InvoiceProgram
     End Sub
 
 
+    ''' <summary>
+    ''' Under Mono the navigator's items act without validating the box being edited, so its edit
+    ''' would be lost on moving; ItemClicked comes first there.
+    ''' </summary>
+    Private Sub InvoicesBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles InvoicesBindingNavigator.ItemClicked
+        Me.ValidateChildren()
+    End Sub
+
     Private Sub InvoicesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoicesBindingNavigatorSaveItem.Click
         Save()
     End Sub

@@ -46,6 +46,20 @@ Public Class InvoiceWindowTests
     End Sub
 
     <Fact>
+    Sub MovingKeepsTheEditOfTheBoxStillBeingTyped()
+        SeededDatabase()
+        Dim window As InvoiceProgram = OpenInvoiceWindow()
+        window.txtFirstName.Focus()
+        window.txtFirstName.Text = "Anne"
+        ' A mouse click on a navigator item raises ItemClicked, then the item's Click.
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(window.InvoicesBindingNavigator, {New ToolStripItemClickedEventArgs(window.BindingNavigatorMoveNextItem)})
+        window.BindingNavigatorMoveNextItem.PerformClick()
+        window.BindingNavigatorMovePreviousItem.PerformClick()
+        Assert.Equal("Anne", window.txtFirstName.Text)
+        CloseWithoutSaving(window)
+    End Sub
+
+    <Fact>
     Sub QuantityAndPriceGiveSubtotalTaxAndTotalAsCurrency()
         SeededDatabase()
         Dim window As InvoiceProgram = OpenInvoiceWindow()
