@@ -74,10 +74,11 @@ Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Clicks a control as a user does, for controls that have no PerformClick.
+    ''' Raises a control's event as a user's click, hover or leave does, through its protected
+    ''' On... method, for controls that have no PerformClick.
     ''' </summary>
-    Sub ClickOn(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    Sub Raise(ByVal control As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
 End Module

@@ -91,9 +91,9 @@ Public Class InvoiceWindowTests
     Sub AddTaxMakesTaxAndTotalFollowTheBox()
         SeededDatabase()
         Dim window As InvoiceProgram = OpenInvoiceWindow()
-        ClickOn(window.chkTax)
+        Raise(window.chkTax, "OnClick")
         AssertTotals(window, "$30.00", "$0.00", "$30.00")
-        ClickOn(window.chkTax)
+        Raise(window.chkTax, "OnClick")
         AssertTotals(window, "$30.00", "$2.10", "$32.10")
         CloseWithoutSaving(window)
     End Sub
@@ -185,10 +185,6 @@ Public Class InvoiceWindowTests
         Raise(window.LinkJalneNia, "OnMouseLeave")
         Assert.Equal("", window.ToolStripStatusTTip.Text)
         CloseWithoutSaving(window)
-    End Sub
-
-    Private Shared Sub Raise(ByVal control As Control, ByVal method As String)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
     <Fact>
