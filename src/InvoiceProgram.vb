@@ -23,6 +23,7 @@ Public Class InvoiceProgram
         ToolStripStatusTTip.Text = ""
         ' The currency manager's PositionChanged comes after the bindings have shown the invoice.
         AddHandler InvoicesBindingSource.CurrencyManager.PositionChanged, AddressOf InvoicesBindingSource_PositionChanged
+        AddHandler InvoicesBindingSource.CurrencyManager.ListChanged, AddressOf InvoicesBindingSource_ListChanged
         For Each FieldBinding As Binding In InvoicesBindingSource.CurrencyManager.Bindings
             AddHandler FieldBinding.Parse, AddressOf Binding_Parse
         Next
@@ -365,6 +366,8 @@ Public Class InvoiceProgram
             Me.ValidateChildren()
             Me.InvoicesBindingSource.EndEdit()
             Me.InvoicesTableAdapter.Update(Me.InvoiceDataSet.Invoices)
+            ' Under Mono the bound label doesn't follow the number that Update reads back.
+            lblInvNum.DataBindings("Text").ReadValue()
         Catch ex As Exception
             MessageBox.Show("Error" + vbCrLf + ex.Message, "Connection Problem")
         End Try
@@ -417,7 +420,7 @@ Public Class InvoiceProgram
     ''' The new row is added and shown first, so the defaults land in the new record.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
-        InvoicesBindingSource.Position = InvoicesBindingSource.IndexOf(InvoicesBindingSource.AddNew())
+        InvoicesBindingSource.AddNew()
         Resets()
     End Sub
 
@@ -427,6 +430,18 @@ Public Class InvoiceProgram
     ''' </summary>
     Private Sub InvoicesBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Calc()
+    End Sub
+
+    ''' <summary>
+    ''' Unlike the .NET Framework's, Mono's currency manager stays where it was when an invoice is
+    ''' added, and raises no PositionChanged when the next invoice takes a deleted one's place.
+    ''' </summary>
+    Private Sub InvoicesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            InvoicesBindingSource.Position = e.NewIndex
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted Then
+            Calc()
+        End If
     End Sub
 
     ''' <summary>

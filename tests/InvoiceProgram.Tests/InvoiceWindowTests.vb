@@ -109,9 +109,11 @@ Public Class InvoiceWindowTests
         Assert.Equal("Ann", window.InvoiceDataSet.Invoices(0).CustomerFirstName)
         Assert.Equal(DataRowState.Unchanged, window.InvoiceDataSet.Invoices(0).RowState)
         window.BindingNavigatorDeleteItem.PerformClick()
+        window.BindingNavigatorMoveFirstItem.PerformClick()
         window.BindingNavigatorDeleteItem1.PerformClick()
         Assert.Equal(1, window.InvoicesBindingSource.Count)
-        Assert.Equal("Ann", window.txtFirstName.Text)
+        Assert.Equal({"Bob", "$50.00"}, {window.txtFirstName.Text, window.txtPrice.Text})
+        AssertTotals(window, "$100.00", "$0.00", "$100.00")
         CloseWithoutSaving(window)
     End Sub
 
@@ -142,6 +144,7 @@ Public Class InvoiceWindowTests
         Assert.Equal(2, stored.Count)
         Assert.Equal("Anne", stored(0).CustomerFirstName)
         Assert.Equal({"3", "Cy", "4", "25"}, {CStr(stored(1).InvoiceNumber), stored(1).CustomerFirstName, CStr(stored(1).Quantity), CStr(stored(1).Price)})
+        Assert.Equal("3", window.lblInvNum.Text)
 
         Enter(window.txtDescription, "Wipers", window.txtQuantity)
         Assert.Empty(Captions(DialogResult.OK, AddressOf window.InvoicesBindingNavigatorSaveItem.PerformClick))
@@ -212,6 +215,9 @@ Public Class InvoiceWindowTests
         Assert.Equal(#1/2/2026#, window.MonthCalendar1.SelectionStart)
         window.BindingNavigatorMoveNextItem1.PerformClick()
         Assert.Equal(#2/3/2026#, window.MonthCalendar1.SelectionStart)
+        window.BindingNavigatorAddNewItem1.PerformClick()
+        Assert.Equal({"3", "of 3"}, {window.BindingNavigatorPositionItem1.Text, window.BindingNavigatorCountItem1.Text})
+        Assert.Equal(Today, window.MonthCalendar1.SelectionStart)
         CloseWithoutSaving(window)
     End Sub
 
