@@ -24,7 +24,10 @@ Public Class InvoiceProgram
         ' The currency manager's PositionChanged comes after the bindings have shown the invoice.
         AddHandler InvoicesBindingSource.CurrencyManager.PositionChanged, AddressOf InvoicesBindingSource_PositionChanged
         AddHandler InvoicesBindingSource.CurrencyManager.ListChanged, AddressOf InvoicesBindingSource_ListChanged
+        ' Mono's Binding constructor ignores formattingEnabled; with it a failure while showing a
+        ' value, e.g. lblInvNum_TextChanged on a blank price, doesn't stop the program.
         For Each FieldBinding As Binding In InvoicesBindingSource.CurrencyManager.Bindings
+            FieldBinding.FormattingEnabled = True
             AddHandler FieldBinding.Parse, AddressOf Binding_Parse
         Next
         ' Saves all of the form's labels in a collection

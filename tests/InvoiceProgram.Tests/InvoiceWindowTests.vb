@@ -218,6 +218,8 @@ Public Class InvoiceWindowTests
         window.BindingNavigatorAddNewItem1.PerformClick()
         Assert.Equal({"3", "of 3"}, {window.BindingNavigatorPositionItem1.Text, window.BindingNavigatorCountItem1.Text})
         Assert.Equal(Today, window.MonthCalendar1.SelectionStart)
+        window.BindingNavigatorMoveFirstItem1.PerformClick()
+        Assert.Equal(#1/2/2026#, window.MonthCalendar1.SelectionStart)
         CloseWithoutSaving(window)
     End Sub
 
