@@ -211,12 +211,14 @@ Public Class InvoiceProgram
 
         If IsNumeric(txtPrice.Text) Then
 
-            ' A price over 1000 skips Calc whichever answer is given. Answering Yes sends focus
-            ' back so the price can be corrected.
+            ' A price over 1000 is queried first. Answering Yes sends focus back so the price can
+            ' be corrected; No keeps it and computes the totals.
             If txtPrice.Text > 1000 Then
                 Response = MessageBox.Show("Is Price too High?", "Out of Range", MessageBoxButtons.YesNo)
                 If Response = DialogResult.Yes Then
                     txtPrice.Focus()
+                Else
+                    Calc()
                 End If
             Else
                 Calc()
@@ -295,11 +297,10 @@ Public Class InvoiceProgram
 
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' Static keeps the count across ticks and across races, and btnCountDown does not reset
-        ' it.
+        ' Static keeps the count across ticks; a finished race sets it back for the next countdown.
         Static intremaining As Integer = 4
         ' The first tick shows READY, the second SET and the third GO. After that the count stays
-        ' at or below 1, so every tick takes the GO branch.
+        ' at or below 1, so every tick of the race takes the GO branch.
         lblCount.Text = intremaining
         intremaining -= 1
         If intremaining = 3 Then
@@ -344,6 +345,7 @@ Public Class InvoiceProgram
                 End With
                 Timer1.Enabled = 0
             End If
+            If Not Timer1.Enabled Then intremaining = 4
         End If
     End Sub
 

@@ -84,6 +84,8 @@ Public Class InvoiceWindowTests
         Assert.Equal({"Out of Range"}, Captions(DialogResult.Yes, AddressOf window.txtDescription.Focus))
         Assert.Same(window.txtPrice, window.ActiveControl)
         AssertTotals(window, "$20.00", "$1.40", "$21.40")
+        Assert.Equal({"Out of Range"}, Captions(DialogResult.No, AddressOf window.txtDescription.Focus))
+        AssertTotals(window, "$3,000.00", "$210.00", "$3,210.00")
         CloseWithoutSaving(window)
     End Sub
 
