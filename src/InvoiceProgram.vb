@@ -12,7 +12,7 @@ Public Class InvoiceProgram
     ''' </summary>
     Dim colFormLabels As New Collection
     Private ctrlFormLabel As Control
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub InvoiceProgram_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.InvoicesTableAdapter.Fill(Me.InvoiceDataSet.Invoices)
         Me.InvoicesTableAdapter.Fill(Me.InvoiceDataSet.Invoices)
         'Formats numbers in Label fields as currency
@@ -64,15 +64,15 @@ Public Class InvoiceProgram
         ToolStripStatusTTip.Text = "Takes you to http://www.jalnenia.example"
     End Sub
 
-    Private Sub txtCustomerName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.GotFocus
+    Private Sub txtFirstName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.GotFocus
         ToolStripStatusTTip.Text = "Enter Customer's name"
     End Sub
 
-    Private Sub txtCustomerName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.Leave
+    Private Sub txtFirstName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.Leave
         ToolStripStatusTTip.Text = ""
     End Sub
 
-    Private Sub txtCustomerName_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.MouseHover
+    Private Sub txtFirstName_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.MouseHover
         ToolStripStatusTTip.Text = "Enter Customer's name"
     End Sub
 
@@ -112,7 +112,7 @@ Public Class InvoiceProgram
         ToolStripStatusTTip.Text = ""
     End Sub
 
-    Private Sub txtCustomerName_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.MouseLeave
+    Private Sub txtFirstName_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.MouseLeave
         ToolStripStatusTTip.Text = ""
     End Sub
 
@@ -267,7 +267,7 @@ Public Class InvoiceProgram
         End If
     End Sub
 
-    Private Sub Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
+    Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
         Resets()
     End Sub
 

@@ -4,7 +4,7 @@ Public NotInheritable Class frmAbout
     ''' Assembly attributes overwrite every designer text here, so change those attributes, not the
     ''' designer.
     ''' </summary>
-    Private Sub AboutBox1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAbout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim ApplicationTitle As String
         ' An empty assembly title falls back to the assembly name, keeping the caption from ending
