@@ -247,13 +247,13 @@ Public Class InvoiceProgram
                 lblSubtotalCalc.Text = (txtQuantity.Text * txtPrice.Text)
 
                 If Me.chkTax.Checked Then
-                    Tax = CDec(lblSubtotalCalc.Text * taxrate)
+                    Tax = lblSubtotalCalc.Text * taxrate
                 Else
-                    Tax = "0" 'Sets Tax to 0 if Add Tax is unchecked
+                    Tax = 0 'Sets Tax to 0 if Add Tax is unchecked
                 End If
 
                 'Sets new formatting for controls
-                lbltaxcalc.Text = CStr(Tax)
+                lbltaxcalc.Text = Tax
                 lblTotalCalc.Text = CDbl(lblSubtotalCalc.Text) + Tax
                 ' Keep the currency formatting after the arithmetic above, which reads the
                 ' unformatted subtotal text.
@@ -331,8 +331,7 @@ Public Class InvoiceProgram
                     .Text += 1
 
                 End With
-                ' 0 converts to False and stops the race.
-                Timer1.Enabled = 0
+                Timer1.Enabled = False
             End If
             If PicRabbit2.Left < -200 Then
                 lblwinner.Text = "The Top Rabbit Wins!!!"
@@ -343,14 +342,14 @@ Public Class InvoiceProgram
                     .Text += 1
 
                 End With
-                Timer1.Enabled = 0
+                Timer1.Enabled = False
             End If
             If Not Timer1.Enabled Then intremaining = 4
         End If
     End Sub
 
     Private Sub btnCountDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountDown.Click
-        Timer1.Enabled = 1
+        Timer1.Enabled = True
         lbltopwinner.Text = ""
         lblbottomwinner.Text = ""
 
